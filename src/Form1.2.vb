@@ -72,11 +72,11 @@ Partial Public Class Form1
         Else
             SeparateBoxF1.Text = set012
         End If
-        ' The Load item is enabled only while set013 is empty or "0".
+        ' The Load item is enabled only while set013 holds a saved list.
         If set013 = "" Or set013 = "0" Then
-            LoadToolStripMenuItem.Enabled = True
-        Else
             LoadToolStripMenuItem.Enabled = False
+        Else
+            LoadToolStripMenuItem.Enabled = True
         End If
 
         ' Both group files are optional. GroupData2 is loaded before GroupData1, and gMenu runs

@@ -393,4 +393,169 @@ Partial Public Class Form1
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The characters that no keyword or base word may hold, as in Form3 and Preferences1.
+    ''' </summary>
+    Private ReadOnly IllegalChars As Char() = {","c, "."c, "/"c, "\"c, "'"c, """"c}
+
+    Private Sub KeywordsT1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles KeywordsT1.Tick
+        ' Add needs at least 2 characters and none of the illegal ones.
+        Dim illegal As Boolean = AddBoxF1.Text.IndexOfAny(IllegalChars) >= 0
+        ToolStripStatusLabel3.Visible = illegal
+        AddButton1.Enabled = Len(AddBoxF1.Text) >= 2 And Not illegal
+    End Sub
+    Private Sub AddBoxF1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles AddBoxF1.KeyDown
+        ' Enter acts only while the button is enabled, so it goes through the same timer checks.
+        If e.KeyCode = Keys.Enter AndAlso AddButton1.Enabled = True Then Call AddWord()
+    End Sub
+    Private Sub AddButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddButton1.Click
+        Call AddWord()
+    End Sub
+    Private Sub AddWord()
+        For i As Integer = 0 To (ListView1.Items.Count - 1)
+            If ListView1.Items.Item(i).Text = AddBoxF1.Text Then
+                MsgBox("The selected word is already listed.") : Exit Sub
+            End If
+        Next i
+        ' set006 = "1" enables a new keyword as it is inserted.
+        ListView1.Items.Add(AddBoxF1.Text).Checked = (set006 = "1")
+    End Sub
+
+    Private Sub RemoveKeyToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveKeyToolStripMenuItem.Click, RemoveKeyContextMenuItem2.Click
+        If ListView1.SelectedItems.Count >= 1 Then ListView1.SelectedItems(0).Remove()
+    End Sub
+    Private Sub DeleteAllKeyToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteAllKeyToolStripMenuItem.Click, DelAllKeyContextMenuItem2.Click
+        ' set005 = "1" deletes without asking.
+        If set005 <> "1" Then
+            If MessageBox.Show("Are you sure you want to delete all keywords?", "Confirm Deleting", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
+        End If
+        ListView1.Items.Clear()
+    End Sub
+    Private Sub EnableAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnableAllToolStripMenuItem.Click, EnableAllContextMenuItem2.Click
+        For Each item As ListViewItem In ListView1.Items
+            item.Checked = True
+        Next
+    End Sub
+    Private Sub DisableAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DisableAllToolStripMenuItem.Click, DisableAllContextMenuItem2.Click
+        For Each item As ListViewItem In ListView1.Items
+            item.Checked = False
+        Next
+    End Sub
+    Private Sub LowercaseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LowercaseToolStripMenuItem.Click, LowercaseContextMenuItem2.Click
+        For Each item As ListViewItem In ListView1.Items
+            item.Text = LCase(item.Text)
+        Next
+    End Sub
+    Private Sub UppercaseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UppercaseToolStripMenuItem.Click, UppercaseContextMenuItem2.Click
+        For Each item As ListViewItem In ListView1.Items
+            item.Text = UCase(item.Text)
+        Next
+    End Sub
+    Private Sub FirstUpperToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirstUpperToolStripMenuItem.Click, FirstUppercaseContextMenuItem2.Click
+        ' Only the first letter changes. For example, "keyWord" becomes "KeyWord".
+        For Each item As ListViewItem In ListView1.Items
+            item.Text = UCase(Mid(item.Text, 1, 1)) & Mid(item.Text, 2)
+        Next
+    End Sub
+
+    Private Sub GoKeyT1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GoKeyT1.Tick
+        ' Go needs a base word without illegal characters and at least one enabled keyword.
+        Dim noBase As Boolean = BaseBoxF1.Text = ""
+        Dim illegal As Boolean = BaseBoxF1.Text.IndexOfAny(IllegalChars) >= 0
+        Dim noKeyword As Boolean = ListView1.CheckedItems.Count = 0
+        ToolStripStatusLabel2.Visible = noBase
+        ToolStripStatusLabel4.Visible = illegal
+        ToolStripStatusLabel1.Visible = noKeyword
+        GoButton1.Enabled = Not (noBase Or illegal Or noKeyword)
+    End Sub
+    Private Sub GoButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GoButton1.Click
+        ' Each enabled keyword makes base & separator & keyword, keyword & separator & base, or
+        ' both, as the Combinations choice says.
+        Dim words As New List(Of String)
+        For Each item As ListViewItem In ListView1.CheckedItems
+            If RadioButton1a.Checked Or RadioButton1c.Checked Then words.Add(BaseBoxF1.Text & SeparateBoxF1.Text & item.Text)
+            If RadioButton1b.Checked Or RadioButton1c.Checked Then words.Add(item.Text & SeparateBoxF1.Text & BaseBoxF1.Text)
+        Next
+        If CheckBox1.Checked Then
+            words.Sort()
+            If RadioButton2a.Checked = False Then words.Reverse()
+        End If
+        ListView3.Items.Clear()
+        For Each word As String In words
+            ListView3.Items.Add(word)
+        Next
+    End Sub
+
+    Private Sub HighlightWordToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HighlightWordToolStripMenuItem.Click
+        If ListView3.SelectedItems.Count >= 1 Then ListView3.SelectedItems(0).BackColor = Color1
+    End Sub
+    Private Sub UnhighlightWordToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnhighlightWordToolStripMenuItem.Click
+        If ListView3.SelectedItems.Count >= 1 Then ListView3.SelectedItems(0).BackColor = ListView3.BackColor
+    End Sub
+    Private Sub UnhighlightAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnhighlightAllToolStripMenuItem.Click
+        For Each item As ListViewItem In ListView3.Items
+            item.BackColor = ListView3.BackColor
+        Next
+    End Sub
+    Private Sub CopyWordToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CopyWordToolStripMenuItem.Click
+        If ListView3.SelectedItems.Count >= 1 Then
+            Clipboard.SetText(ListView3.SelectedItems(0).Text)
+            ' set007 = "1" copies without a sound.
+            If set007 <> "1" Then System.Media.SystemSounds.Asterisk.Play()
+        End If
+    End Sub
+    Private Sub SearchGoogleToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchGoogleToolStripMenuItem.Click
+        If ListView3.SelectedItems.Count >= 1 Then SearchWord("https://www.google.com/search?q=")
+    End Sub
+    Private Sub SearchBingToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchBingToolStripMenuItem.Click
+        If ListView3.SelectedItems.Count >= 1 Then SearchWord("https://www.bing.com/search?q=")
+    End Sub
+    Private Sub SearchWord(ByVal searchPage As String)
+        ' As with the Help menu's links, set001 = "1" opens the page without asking.
+        Dim url As String = searchPage & Uri.EscapeDataString(ListView3.SelectedItems(0).Text)
+        If set001 = "1" Then
+            System.Diagnostics.Process.Start(url)
+        ElseIf MessageBox.Show("Search the web for this word?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            System.Diagnostics.Process.Start(url)
+        End If
+    End Sub
+    Private Sub ColorButton1a_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColorButton1a.Click
+        Dim ColorD As New ColorDialog()
+        If ColorD.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            Color1 = ColorD.Color
+            ColorButton1a.BackColor = Color1
+            ColorButton1b.BackColor = Color1
+        End If
+    End Sub
+
+    Private Sub ExportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportToolStripMenuItem.Click
+        Dim mySaveDialog As New SaveFileDialog
+        With mySaveDialog
+            .Filter = "Text files (*.txt)|*.txt"
+            .DefaultExt = "txt"
+            ' The default export folder, or the Desktop while none is set.
+            If set003 = "" Or set003 = "0" Then
+                .InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
+            Else
+                .InitialDirectory = set003
+            End If
+            If .ShowDialog = System.Windows.Forms.DialogResult.OK Then
+                Try
+                    Using writer As New StreamWriter(.FileName)
+                        For Each item As ListViewItem In ListView3.Items
+                            writer.WriteLine(item.Text)
+                        Next
+                    End Using
+                Catch ex As Exception
+                    MsgBox("An error has occured.")
+                End Try
+            End If
+        End With
+    End Sub
+    Private Sub MenuItems1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItems1.Tick
+        ' Save needs keywords to save, and Export words to export.
+        SaveToolStripMenuItem.Enabled = ListView1.Items.Count >= 1
+        ExportToolStripMenuItem.Enabled = ListView3.Items.Count >= 1
+    End Sub
+
 End Class
