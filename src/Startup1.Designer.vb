@@ -60,7 +60,6 @@ Partial Class Startup1
         '
         'OKButton1
         '
-        Me.OKButton1.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OKButton1.Location = New System.Drawing.Point(257, 150)
         Me.OKButton1.Name = "OKButton1"
         Me.OKButton1.Size = New System.Drawing.Size(75, 23)
