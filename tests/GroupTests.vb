@@ -17,8 +17,7 @@ Public Class GroupTests
     End Function
 
     Private Sub AddKeyword(ByVal p As Preferences1, ByVal word As String)
-        p.AddBoxF1.Text = word
-        Fire(p.KeywordsT1, "OnTick")
+        AddKeywordRule(p, word, True)
         Fire(p.AddButton1, "OnClick")
     End Sub
 
@@ -91,7 +90,7 @@ Public Class GroupTests
                 Pick(p.ListViewC2, 0)
                 SetSetting("Set09", "1")
                 Fire(p.DelButtonC2, "OnClick")
-                Assert.Equal({"blue"}, p.ListViewC2.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                Assert.Equal({"blue"}, Texts(p.ListViewC2))
                 Assert.DoesNotContain("red", FileText(MyProject.Forms.Form1.settingsxml3))
                 Assert.Contains("<kName>blue</kName>", FileText(MyProject.Forms.Form1.settingsxml3))
             End Sub)
@@ -135,7 +134,7 @@ Public Class GroupTests
                 Assert.Equal(2, f1.GroupToolStripMenuItem.DropDownItems.Count)
                 f1.ListView1.Items.Add("old")
                 Fire(f1.GroupToolStripMenuItem.DropDownItems(0), "OnClick")
-                Assert.Equal({"red"}, f1.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                Assert.Equal({"red"}, Texts(f1.ListView1))
             End Sub)
     End Sub
 End Class

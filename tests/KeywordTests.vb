@@ -3,7 +3,7 @@ Imports KeyMux.My
 ''' <summary>The main window's keyword list: adding, the Keyword menu, Save and Load.</summary>
 Public Class KeywordTests
     Private Function Keywords() As String()
-        Return MyProject.Forms.Form1.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()
+        Return Texts(MyProject.Forms.Form1.ListView1)
     End Function
 
     Private Sub Type(ByVal word As String)

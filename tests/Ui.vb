@@ -82,6 +82,11 @@ Module Ui
         If list.Handle <> IntPtr.Zero Then list.Items(index).Selected = True
     End Sub
 
+    ''' <summary>The texts of a list's items, in order.</summary>
+    Public Function Texts(ByVal list As ListView) As String()
+        Return list.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()
+    End Function
+
     ''' <summary>Raises an event of a control or timer through its protected On... method.</summary>
     Public Sub Fire(ByVal target As Object, ByVal method As String, Optional ByVal args As EventArgs = Nothing)
         If args Is Nothing Then args = EventArgs.Empty

@@ -15,7 +15,7 @@ Public Class WordTests
     End Function
 
     Private Function Words() As String()
-        Return MyProject.Forms.Form1.ListView3.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()
+        Return Texts(MyProject.Forms.Form1.ListView3)
     End Function
 
     <Fact>
