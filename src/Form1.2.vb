@@ -283,9 +283,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AboutMyAppToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMyAppToolStripMenuItem.Click
-        Startup1.ShowDialog()
         Startup1.Top = Me.Top + 100
         Startup1.Left = Me.Left + (Me.Width - Startup1.Width) / 2
+        Startup1.ShowDialog()
     End Sub
 
     Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click
@@ -367,13 +367,13 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Polls the active control and sets both menu sets together. Copy and Cut are enabled only
-    ''' when more than one character is selected.
+    ''' when at least one character is selected.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         If TypeOf Me.ActiveControl Is TextBox Then
 
-            If CType(Me.ActiveControl, TextBox).SelectionLength > 1 Then
+            If CType(Me.ActiveControl, TextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
                 ' Cut is only offered for a writable TextBox.
@@ -416,11 +416,11 @@ Partial Public Class Form1
 
         ElseIf TypeOf Me.ActiveControl Is RichTextBox Then
 
-            If CType(Me.ActiveControl, RichTextBox).SelectionLength > 1 Then
+            If CType(Me.ActiveControl, RichTextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
-                CutToolStripMenuItem.Enabled = True
-                CutToolStripMenuItem1.Enabled = True
+                CutToolStripMenuItem.Enabled = Not CType(Me.ActiveControl, RichTextBox).ReadOnly
+                CutToolStripMenuItem1.Enabled = Not CType(Me.ActiveControl, RichTextBox).ReadOnly
             Else
                 CopyToolStripMenuItem.Enabled = False
                 CopyToolStripMenuItem1.Enabled = False

@@ -41,11 +41,11 @@ Partial Public Class Form1
             ' InnerText has already resolved the XML entities once. These Replace calls resolve a
             ' second level of escaping stored in the file. Every Groups node needs gName, gTSecs,
             ' X1, X2 and X3, or SelectSingleNode returns Nothing and the read throws.
-            Dim gh1 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("gName").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim gh2 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("gTSecs").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim gh3 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X1").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim gh4 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X2").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim gh5 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X3").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
+            Dim gh1 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("gName").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim gh2 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("gTSecs").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim gh3 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X1").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim gh4 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X2").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim gh5 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X3").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
             Dim lvi As ListViewItem = ListViewG1.Items.Add(gh1)
             lvi.ImageIndex = 0
             ' Subitem 1 (gTSecs) is the key that RunTimeClick uses to find this group's keywords
@@ -67,11 +67,11 @@ Partial Public Class Form1
         Dim nodes1 As XmlNodeList = xml.SelectNodes("Groups/Keys")
 
         For Each xn As XmlNode In nodes1
-            Dim gh1 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("kName").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim gh2 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("gTSecs").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim gh3 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X1").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim gh4 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X2").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim gh5 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X3").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
+            Dim gh1 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("kName").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim gh2 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("gTSecs").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim gh3 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X1").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim gh4 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X2").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim gh5 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X3").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
             Dim lvi As ListViewItem = ListViewG2.Items.Add(gh1)
             lvi.ImageIndex = 0
             lvi.SubItems.Add(gh2)
@@ -383,9 +383,8 @@ Partial Public Class Form1
             ' falls through to the error message.
             Dim xn As XmlNode = xml.SelectSingleNode("Data/Set13")
             ' Drops the trailing comma. For example, items a and b build "a,b," and store "a,b".
-            ' An empty list passes a length of -1 to Left, which throws and ends in the error
-            ' message.
-            xn.InnerText = Microsoft.VisualBasic.Left(myLine, Len(myLine) - 1)
+            ' An empty list stores an empty Set13.
+            xn.InnerText = Microsoft.VisualBasic.Left(myLine, Math.Max(Len(myLine) - 1, 0))
             xml.Save(settingsxml0)
             MsgBox("Saved...")
         Catch ex As Exception

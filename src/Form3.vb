@@ -247,8 +247,9 @@ Public Class Form3
             Dim dIDS As String
             ' The id is the local date and time parts joined without zero padding, plus part of
             ' the tick count, so its length varies. For example, a TickCount of 123456 adds "456",
-            ' and a TickCount of 42 adds "042".
-            Dim ttime As Long = Environment.TickCount
+            ' and a TickCount of 42 adds "042". The sign bit is cleared, as TickCount turns negative
+            ' after about 25 days of uptime.
+            Dim ttime As Long = Environment.TickCount And Integer.MaxValue
             Dim currdate As DateTime = DateTime.Now
             If ttime < 100 Then
                 dIDS = currdate.Year & currdate.Month & currdate.Day & currdate.Hour & currdate.Minute & currdate.Second & "0" & ttime

@@ -342,7 +342,7 @@ Public Class Preferences1
         ' This runs on the timer's default 100 ms interval. It keeps the Edit menu and the context
         ' menu in step for whichever text box is active.
         If TypeOf Me.ActiveControl Is TextBox = True Then
-            If CType(Me.ActiveControl, TextBox).SelectionLength > 1 Then
+            If CType(Me.ActiveControl, TextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True : CopyToolStripMenuItem1.Enabled = True
                 ' Read-only boxes such as the path boxes allow Copy but never Cut or Paste.
                 If CType(Me.ActiveControl, TextBox).ReadOnly = False Then
@@ -371,9 +371,9 @@ Public Class Preferences1
             End If
 
         ElseIf TypeOf Me.ActiveControl Is RichTextBox = True Then
-            If CType(Me.ActiveControl, RichTextBox).SelectionLength > 1 Then
+            If CType(Me.ActiveControl, RichTextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True : CopyToolStripMenuItem1.Enabled = True
-                CutToolStripMenuItem.Enabled = True : CutToolStripMenuItem1.Enabled = True
+                CutToolStripMenuItem.Enabled = Not CType(Me.ActiveControl, RichTextBox).ReadOnly : CutToolStripMenuItem1.Enabled = Not CType(Me.ActiveControl, RichTextBox).ReadOnly
             Else
                 CopyToolStripMenuItem.Enabled = False : CopyToolStripMenuItem1.Enabled = False
                 CutToolStripMenuItem.Enabled = False : CutToolStripMenuItem1.Enabled = False
@@ -529,11 +529,11 @@ Public Class Preferences1
 
         For Each keyword As Xml.XmlNode In node
 
-            Dim keywordName As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("gName").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim keywordTSecs As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("gTSecs").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim keywordX1 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X1").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim keywordX2 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X2").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim keywordX3 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X3").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
+            Dim keywordName As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("gName").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordTSecs As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("gTSecs").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordX1 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X1").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordX2 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X2").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordX3 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X3").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
 
             Dim lvItem As ListViewItem = Me.ListViewC1.Items.Add(keywordName)
             lvItem.ImageIndex = 0 : lvItem.SubItems.Add(keywordTSecs) : lvItem.SubItems.Add(keywordX1)
@@ -771,11 +771,11 @@ Public Class Preferences1
 
         For Each keyword As Xml.XmlNode In node
 
-            Dim keywordName As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("kName").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim keywordTSecs As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("gTSecs").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim keywordX1 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X1").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim keywordX2 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X2").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim keywordX3 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X3").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
+            Dim keywordName As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("kName").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordTSecs As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("gTSecs").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordX1 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X1").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordX2 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X2").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordX3 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X3").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
             ' Only keywords whose gTSecs matches the selected group's TotalSecs are shown in
             ' ListViewC2.
             If keywordTSecs = TSecsBoxC1.Text Then
@@ -797,11 +797,11 @@ Public Class Preferences1
 
         For Each keyword As Xml.XmlNode In node
 
-            Dim keywordName As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("kName").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim keywordTSecs As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("gTSecs").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim keywordX1 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X1").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim keywordX2 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X2").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
-            Dim keywordX3 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X3").InnerText, "&amp;", "&"), "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'")
+            Dim keywordName As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("kName").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordTSecs As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("gTSecs").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordX1 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X1").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordX2 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X2").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordX3 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X3").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
 
             Dim lvItem As ListViewItem = Me.ListViewC2b.Items.Add(keywordName)
             lvItem.ImageIndex = 0 : lvItem.SubItems.Add(keywordTSecs) : lvItem.SubItems.Add(keywordX1)

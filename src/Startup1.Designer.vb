@@ -80,7 +80,7 @@ Partial Class Startup1
         Me.MinimizeBox = False
         Me.Name = "Startup1"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Startup1"
         Me.ResumeLayout(False)
 
