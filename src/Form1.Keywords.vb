@@ -239,7 +239,7 @@ Partial Public Class Form1
         AddBoxF1.SelectionLength = UndoTableZ3(TextPossitionZ3).uSellengthZ3
         AddBoxF1.ScrollToCaret()
     End Sub
-    Private Sub AddBoxF1b_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddBoxF1.TextChanged
+    Private Sub AddBoxF1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddBoxF1.TextChanged
         If TextchangeFlagZ3 = False Then
             TextPossitionZ3 = TextPossitionZ3 + 1
             ReDim Preserve UndoTableZ3(TextPossitionZ3)

@@ -199,7 +199,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub QuitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         TimerO.Enabled = False
         Dim cnt As Integer
         ' 101 steps down to fully transparent. Sleep(0) only yields the thread and adds no delay.
@@ -221,7 +221,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub UsersGuideToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsersGuideToolStripMenuItem.Click
+    Private Sub UsersGuideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsersGuideToolStripMenuItem.Click
         If set001 = "1" Then 'Automatic Sliently access (if already has shown setting)
             System.Diagnostics.Process.Start("http://www.vendor.example/quicktime/eng/keymux/usersguide.php")
         ElseIf MessageBox.Show("Access developer's web site?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
@@ -229,7 +229,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub VersionHistoryToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VersionHistoryToolStripMenuItem.Click
+    Private Sub VersionHistoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VersionHistoryToolStripMenuItem.Click
 
         If set001 = "1" Then 'Automatic Sliently access (if already has shown setting)
             System.Diagnostics.Process.Start("http://www.vendor.example/quicktime/eng/keymux.php#history")
@@ -239,7 +239,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub SupportToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SupportToolStripMenuItem.Click
+    Private Sub SupportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SupportToolStripMenuItem.Click
         If set001 = "1" Then 'Automatic Sliently access (if already has shown setting)
             System.Diagnostics.Process.Start("http://support.vendor.example/?p=2519")
         ElseIf MessageBox.Show("Access developer's web site?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then

@@ -952,7 +952,7 @@ Public Class Preferences1
         End If
     End Sub
 
-    Private Sub AddBoxF1b_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddBoxF1.TextChanged
+    Private Sub AddBoxF1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddBoxF1.TextChanged
         If TextchangeFlagZ3 = False Then
             TextPossitionZ3 += 1
             ReDim Preserve UndoTableZ3(TextPossitionZ3)
