@@ -1,4 +1,3 @@
-Imports K = KeyMux.B02_Read
 Imports System.Xml
 Imports System.IO
 Partial Public Class Form1
@@ -82,7 +81,7 @@ Partial Public Class Form1
         Next
         ' A value of "1" turns autocomplete off for the Add box. The collection is still cleared
         ' above.
-        If K.set010 <> "1" Then
+        If set010 <> "1" Then
             For x = 0 To (ListViewG2.Items.Count - 1)
                 AutoCollection.Add(ListViewG2.Items(x).SubItems(0).Text)
             Next
@@ -131,7 +130,7 @@ Partial Public Class Form1
             ' A keyword belongs to the group when its gTSecs equals the group's gTSecs.
             If ListViewG2.Items(i).SubItems(1).Text = ts Then
                 ListView1.Items.Add(ListViewG2.Items(i).SubItems(0).Text)
-                If K.set006 = True Then
+                If set006 = True Then
                     ' The index of the item just added, so only the new row is checked.
                     Dim multr As Integer = (ListView1.Items.Count - 1)
                     ListView1.Items.Item(multr).Checked = True
@@ -361,11 +360,11 @@ Partial Public Class Form1
     Private Sub LoadToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoadToolStripMenuItem.Click
         Call B02_Read.ReadSettings()
         ' An empty value or "0" means no list was saved, and the current list is left as it is.
-        If Not K.set013 = "" And Not K.set013 = "0" Then
+        If Not set013 = "" And Not set013 = "0" Then
             ListView1.Items.Clear()
-            Dim gcount As Integer = CountFields(K.set013, ",")
-            For x As Integer = 1 To CountFields(K.set013, ",")
-                ListView1.Items.Add(NthField(K.set013, ",", x))
+            Dim gcount As Integer = CountFields(set013, ",")
+            For x As Integer = 1 To CountFields(set013, ",")
+                ListView1.Items.Add(NthField(set013, ",", x))
             Next x
         End If
     End Sub
