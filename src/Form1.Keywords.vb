@@ -104,8 +104,7 @@ Partial Public Class Form1
 
     Public Sub RunTimeClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim count As Integer
-        Dim Tsitem1 As New ToolStripMenuItem
-        Tsitem1 = CType(sender, ToolStripMenuItem)
+        Dim Tsitem1 As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
         Dim vna As String = Tsitem1.Text
         Dim vni As String = ""
         For count = 0 To (ListViewG1.Items.Count - 1)
@@ -132,8 +131,7 @@ Partial Public Class Form1
                 ListView1.Items.Add(ListViewG2.Items(i).SubItems(0).Text)
                 If set006 = True Then
                     ' The index of the item just added, so only the new row is checked.
-                    Dim multr As Integer = (ListView1.Items.Count - 1)
-                    ListView1.Items.Item(multr).Checked = True
+                    ListView1.Items.Item(ListView1.Items.Count - 1).Checked = True
                 End If
             End If
         Next i
@@ -362,7 +360,6 @@ Partial Public Class Form1
         ' An empty value or "0" means no list was saved, and the current list is left as it is.
         If Not set013 = "" And Not set013 = "0" Then
             ListView1.Items.Clear()
-            Dim gcount As Integer = CountFields(set013, ",")
             For x As Integer = 1 To CountFields(set013, ",")
                 ListView1.Items.Add(NthField(set013, ",", x))
             Next x

@@ -42,7 +42,6 @@ Partial Public Class Form1
     Public settingsxml0 As String 'to store the path of the setting.xml for Form2-Form6.
     Public settingsxml2 As String 'to store the path of the setting.xml for Form1-Form6.
     Public settingsxml3 As String
-    Dim myFName0 As String
     ''' <summary>
     ''' The three-argument FromArgb takes red, green and blue and sets alpha to 255, so this color
     ''' is fully opaque: red 255, green 192, blue 192.

@@ -4,12 +4,7 @@ Public Class Form3
         QuitToolStripMenuItem.Enabled = False
 
         'Add Title
-        Dim tlge As String = "Creating keyword group..."
-        If tlge = "" Then
-            Me.Text = Form1.AppTitle
-        Else
-            Me.Text = tlge
-        End If
+        Me.Text = "Creating keyword group..."
 
         ' Form1 reads "1" as this dialog being open. FormClosed resets it to "0".
         Form1.Form3Box1.Text = "1"

@@ -496,9 +496,7 @@ Public Class Preferences1
             .WriteStartDocument()
             .WriteStartElement("Groups")
 
-            Dim item As New ListViewItem
-
-            For Each item In ListViewC1.Items
+            For Each item As ListViewItem In ListViewC1.Items
 
                 ' Each entry uses the same element name as the root, which is why gLoad selects
                 ' "Groups/Groups".
@@ -664,7 +662,6 @@ Public Class Preferences1
         ' keeps the button off.
         If Len(Btemp1) >= 2 Then
             control1 = 1
-            Dim keywords As Char() = IO.Path.GetInvalidFileNameChars
             Dim illegalChars As Char() = {","c, "."c, "/"c, "\"c, "'"c, """"c}
             If Btemp1.IndexOfAny(illegalChars) < 0 Then
                 ToolStripStatusLabel2.Visible = False
@@ -739,10 +736,9 @@ Public Class Preferences1
             .WriteStartDocument()
             .WriteStartElement("Groups")
 
-            Dim item As New ListViewItem
             ' ListViewC2b must hold the keywords of all groups. Any keyword missing from it would
             ' be dropped from the file here.
-            For Each item In ListViewC2b.Items
+            For Each item As ListViewItem In ListViewC2b.Items
 
                 ' The element names kName, gTSecs and X1 to X3 must match the paths read by gLoad2
                 ' and gLoad2b.
