@@ -40,19 +40,19 @@ Partial Public Class Form1
             ' InnerText has already resolved the XML entities once. These Replace calls resolve a
             ' second level of escaping stored in the file. Every Groups node needs gName, gTSecs,
             ' X1, X2 and X3, or SelectSingleNode returns Nothing and the read throws.
-            Dim gh1 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("gName").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim gh2 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("gTSecs").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim gh3 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X1").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim gh4 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X2").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim gh5 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X3").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim lvi As ListViewItem = ListViewG1.Items.Add(gh1)
+            Dim groupName As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("gName").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim groupTSecs As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("gTSecs").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim groupX1 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X1").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim groupX2 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X2").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim groupX3 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X3").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim lvi As ListViewItem = ListViewG1.Items.Add(groupName)
             lvi.ImageIndex = 0
             ' Subitem 1 (gTSecs) is the key that RunTimeClick uses to find this group's keywords
             ' in ListViewG2.
-            lvi.SubItems.Add(gh2)
-            lvi.SubItems.Add(gh3)
-            lvi.SubItems.Add(gh4)
-            lvi.SubItems.Add(gh5)
+            lvi.SubItems.Add(groupTSecs)
+            lvi.SubItems.Add(groupX1)
+            lvi.SubItems.Add(groupX2)
+            lvi.SubItems.Add(groupX3)
             lvi = Nothing
         Next
     End Sub
@@ -66,17 +66,17 @@ Partial Public Class Form1
         Dim nodes1 As XmlNodeList = xml.SelectNodes("Groups/Keys")
 
         For Each xn As XmlNode In nodes1
-            Dim gh1 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("kName").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim gh2 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("gTSecs").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim gh3 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X1").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim gh4 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X2").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim gh5 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X3").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim lvi As ListViewItem = ListViewG2.Items.Add(gh1)
+            Dim keywordName As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("kName").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordTSecs As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("gTSecs").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordX1 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X1").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordX2 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X2").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim keywordX3 As String = Replace(Replace(Replace(Replace(Replace(xn.SelectSingleNode("X3").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim lvi As ListViewItem = ListViewG2.Items.Add(keywordName)
             lvi.ImageIndex = 0
-            lvi.SubItems.Add(gh2)
-            lvi.SubItems.Add(gh3)
-            lvi.SubItems.Add(gh4)
-            lvi.SubItems.Add(gh5)
+            lvi.SubItems.Add(keywordTSecs)
+            lvi.SubItems.Add(keywordX1)
+            lvi.SubItems.Add(keywordX2)
+            lvi.SubItems.Add(keywordX3)
             lvi = Nothing
         Next
         ' A value of "1" turns autocomplete off for the Add box. The collection is still cleared
@@ -105,20 +105,20 @@ Partial Public Class Form1
     Public Sub RunTimeClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim count As Integer
         Dim Tsitem1 As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
-        Dim vna As String = Tsitem1.Text
-        Dim vni As String = ""
+        Dim groupName As String = Tsitem1.Text
+        Dim groupTSecs As String = ""
         For count = 0 To (ListViewG1.Items.Count - 1)
             ' The group is found by its menu text. The loop does not stop at a match, so if two
             ' groups share a name, the last one wins.
-            If ListViewG1.Items(count).SubItems(0).Text = vna Then
-                vni = ListViewG1.Items(count).SubItems(1).Text
+            If ListViewG1.Items(count).SubItems(0).Text = groupName Then
+                groupTSecs = ListViewG1.Items(count).SubItems(1).Text
             End If
         Next count
         ListView1.Items.Clear()
         ' No matching group, or a group with an empty gTSecs, leaves the list cleared and shows
         ' the error.
-        If vni <> "" Then
-            GroupKeys(vni)
+        If groupTSecs <> "" Then
+            GroupKeys(groupTSecs)
         Else
             MsgBox("An error has occured.")
             Exit Sub

@@ -239,7 +239,7 @@ Public Class Form3
         Try
 
             'Create date id
-            Dim dIDS As String
+            Dim dateId As String
             ' The id is the local date and time parts joined without zero padding, plus part of
             ' the tick count, so its length varies. For example, a TickCount of 123456 adds "456",
             ' and a TickCount of 42 adds "042". The sign bit is cleared, as TickCount turns negative
@@ -247,13 +247,13 @@ Public Class Form3
             Dim ttime As Long = Environment.TickCount And Integer.MaxValue
             Dim currdate As DateTime = DateTime.Now
             If ttime < 100 Then
-                dIDS = currdate.Year & currdate.Month & currdate.Day & currdate.Hour & currdate.Minute & currdate.Second & "0" & ttime
+                dateId = currdate.Year & currdate.Month & currdate.Day & currdate.Hour & currdate.Minute & currdate.Second & "0" & ttime
             Else
-                dIDS = currdate.Year & currdate.Month & currdate.Day & currdate.Hour & currdate.Minute & currdate.Second & Strings.Right(ttime, 3)
+                dateId = currdate.Year & currdate.Month & currdate.Day & currdate.Hour & currdate.Minute & currdate.Second & Strings.Right(ttime, 3)
             End If
 
             ' The new row holds the name, the id and three columns that start at "0".
-            Preferences1.ListViewC1.Items.Add(New ListViewItem(New String() {AddBoxF1.Text, dIDS, "0", "0", "0"}))
+            Preferences1.ListViewC1.Items.Add(New ListViewItem(New String() {AddBoxF1.Text, dateId, "0", "0", "0"}))
 
             'Save settings
             Preferences1.gSave()

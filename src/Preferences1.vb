@@ -525,17 +525,17 @@ Public Class Preferences1
         ' InnerText then throws.
         Dim node As Xml.XmlNodeList = gDoc.SelectNodes("Groups/Groups")
 
-        For Each keyword As Xml.XmlNode In node
+        For Each group As Xml.XmlNode In node
 
-            Dim keywordName As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("gName").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim keywordTSecs As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("gTSecs").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim keywordX1 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X1").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim keywordX2 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X2").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
-            Dim keywordX3 As String = Replace(Replace(Replace(Replace(Replace(keyword.SelectSingleNode("X3").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim groupName As String = Replace(Replace(Replace(Replace(Replace(group.SelectSingleNode("gName").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim groupTSecs As String = Replace(Replace(Replace(Replace(Replace(group.SelectSingleNode("gTSecs").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim groupX1 As String = Replace(Replace(Replace(Replace(Replace(group.SelectSingleNode("X1").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim groupX2 As String = Replace(Replace(Replace(Replace(Replace(group.SelectSingleNode("X2").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
+            Dim groupX3 As String = Replace(Replace(Replace(Replace(Replace(group.SelectSingleNode("X3").InnerText, "&lt;", "<"), "&gt;", ">"), "&quot;", Chr(34)), "&apos;", "'"), "&amp;", "&")
 
-            Dim lvItem As ListViewItem = Me.ListViewC1.Items.Add(keywordName)
-            lvItem.ImageIndex = 0 : lvItem.SubItems.Add(keywordTSecs) : lvItem.SubItems.Add(keywordX1)
-            lvItem.SubItems.Add(keywordX2) : lvItem.SubItems.Add(keywordX3) : lvItem = Nothing
+            Dim lvItem As ListViewItem = Me.ListViewC1.Items.Add(groupName)
+            lvItem.ImageIndex = 0 : lvItem.SubItems.Add(groupTSecs) : lvItem.SubItems.Add(groupX1)
+            lvItem.SubItems.Add(groupX2) : lvItem.SubItems.Add(groupX3) : lvItem = Nothing
         Next
 
     End Sub
@@ -585,8 +585,8 @@ Public Class Preferences1
 
         If ConfirmationDeleteCheck = True Then
 
-            Dim temp3 As String = TSecsBoxC1.Text
-            If temp3 = "" Then
+            Dim groupTSecs As String = TSecsBoxC1.Text
+            If groupTSecs = "" Then
                 MsgBox("An error has occured.")
             Else
                 ' The loop runs backwards so that RemoveAt does not shift rows that have not been
@@ -595,7 +595,7 @@ Public Class Preferences1
                     ' A keyword belongs to a group when its second column equals the group's
                     ' TotalSecs value. Every keyword of the deleted group is removed from the full
                     ' list.
-                    If ListViewC2b.Items.Item(ir).SubItems(1).Text = temp3 Then
+                    If ListViewC2b.Items.Item(ir).SubItems(1).Text = groupTSecs Then
                         ListViewC2b.Items.RemoveAt(ir)
                     End If
                 Next ir
@@ -655,19 +655,19 @@ Public Class Preferences1
     End Sub
 
     Private Sub KeywordsT1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeywordsT1.Tick
-        Dim Btemp1 As String = AddBoxF1.Text
+        Dim keyword As String = AddBoxF1.Text
         Dim control1, control2, control3 As Integer
         ' Add needs at least 2 characters, none of , . / \ ' or a double quote, and a selected
         ' group with a TotalSecs value. For example, "ab.c" shows the illegal-characters label and
         ' keeps the button off.
-        If Len(Btemp1) >= 2 Then
+        If Len(keyword) >= 2 Then
             control1 = 1
             Dim illegalChars As Char() = {","c, "."c, "/"c, "\"c, "'"c, """"c}
-            If Btemp1.IndexOfAny(illegalChars) < 0 Then
+            If keyword.IndexOfAny(illegalChars) < 0 Then
                 ToolStripStatusLabel2.Visible = False
                 control2 = 1
             Else
-                If Len(Btemp1) >= 2 Then
+                If Len(keyword) >= 2 Then
                     ToolStripStatusLabel2.Visible = True
                 End If
                 control2 = 0
@@ -683,7 +683,7 @@ Public Class Preferences1
         Else
             ' The warning labels appear only once at least 2 characters are typed, so an empty box
             ' shows no warnings.
-            If Len(Btemp1) >= 2 Then
+            If Len(keyword) >= 2 Then
                 ToolStripStatusLabel1.Visible = True
             End If
             control3 = 0
@@ -703,12 +703,12 @@ Public Class Preferences1
         Call AddWord()
     End Sub
     Sub AddWord()
-        Dim xclick As String = AddBoxF1.Text
+        Dim keyword As String = AddBoxF1.Text
         Dim xcounter As Integer = 0
         ' Duplicates are checked only against the selected group's keywords, so the same word can
         ' appear in several groups.
         For i As Integer = 0 To (ListViewC2.Items.Count - 1)
-            If ListViewC2.Items.Item(i).SubItems(0).Text = xclick Then
+            If ListViewC2.Items.Item(i).SubItems(0).Text = keyword Then
                 xcounter = xcounter + 1
             End If
         Next
@@ -825,16 +825,16 @@ Public Class Preferences1
 
         If ConfirmationDeleteCheck = True Then
             Dim index, indexMain As Integer
-            Dim temp3 As String
-            Dim temp4 As String
+            Dim keywordName As String
+            Dim keywordTSecs As String
             Try
                 index = ListViewC2.SelectedItems(0).Index
-                temp3 = ListViewC2.Items.Item(index).SubItems(0).Text
-                temp4 = ListViewC2.Items.Item(index).SubItems(1).Text
+                keywordName = ListViewC2.Items.Item(index).SubItems(0).Text
+                keywordTSecs = ListViewC2.Items.Item(index).SubItems(1).Text
                 For i3 As Integer = 0 To (ListViewC2b.Items.Count - 1)
                     ' Matching on both name and TotalSecs picks the keyword of this group and not
                     ' a same-named keyword in another group.
-                    If ListViewC2b.Items.Item(i3).SubItems(0).Text = temp3 And ListViewC2b.Items.Item(i3).SubItems(1).Text = temp4 Then
+                    If ListViewC2b.Items.Item(i3).SubItems(0).Text = keywordName And ListViewC2b.Items.Item(i3).SubItems(1).Text = keywordTSecs Then
                         indexMain = i3
                     End If
                 Next i3
