@@ -34,7 +34,7 @@ Partial Public Class Form1
 
         ' Runs after the folders exist and before ReadSettings, whose set values are used from
         ' here on.
-        Call B01_Settings.CreateSettings() 'read from here
+        Call B01_Settings.CreateSettings()
 
         settingsxml2 = Path.GetFullPath(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & CompanyFolder & "\" & AppFolder & "\GroupData1.xml")
         settingsxml3 = Path.GetFullPath(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & CompanyFolder & "\" & AppFolder & "\GroupData2.xml")

@@ -39,9 +39,9 @@ Partial Public Class Form1
     Public AppDescription As String = AppTitle + " is a simple Windows application that can help the user come up with a bunch of name candidates by combining keywords."
 
 
-    Public settingsxml0 As String 'to store the path of the setting.xml for Form2-Form6.
-    Public settingsxml2 As String 'to store the path of the setting.xml for Form1-Form6.
-    Public settingsxml3 As String
+    Public settingsxml0 As String 'the path of setting.xml, for every form.
+    Public settingsxml2 As String 'the path of GroupData1.xml, the keyword groups.
+    Public settingsxml3 As String 'the path of GroupData2.xml, the groups' keywords.
     ''' <summary>
     ''' The three-argument FromArgb takes red, green and blue and sets alpha to 255, so this color
     ''' is fully opaque: red 255, green 192, blue 192.
